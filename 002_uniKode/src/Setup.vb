@@ -20,9 +20,11 @@ Public Class Setup
 
         If RadioButtonClick.Checked Then RegValue_Set(RegRoot.HKLM, RegKey_ThisSoftware, "Input", "Click") Else RegValue_Set(RegRoot.HKLM, RegKey_ThisSoftware, "Input", "RollOver")
 
-        ' Hiding keeps this instance for reuse. Load runs only on the first show, so later shows
-        ' keep the current buttons rather than reading the registry again.
-        Me.Visible = False
+        ' Closing a dialog shown modally only hides it, which keeps this instance for reuse. Load
+        ' runs only on the first show, so later shows keep the current buttons rather than reading
+        ' the registry again. (Setting Visible to False instead leaves the main window disabled
+        ' under Mono.)
+        Me.Close()
 
 
     End Sub
@@ -53,7 +55,7 @@ Public Class Setup
     End Sub
 
     Private Sub uiCmdcancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles uiCmdcancel.Click
-        Me.Visible = False
+        Me.Close()
     End Sub
 
     Private Sub LinkLabelWebsite_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabelWebsite.LinkClicked
