@@ -25,7 +25,7 @@ Module Registre
                     k = Registry.LocalMachine.OpenSubKey(Key)
             End Select
 
-            TempString = k.GetValue(ValueName).ToString()
+            TempString = k.GetValue(ValueName, "").ToString()
 
             k.Close()
         Catch ex As Exception
@@ -37,18 +37,24 @@ Module Registre
 
     ''' <summary>
     ''' CreateSubKey creates the key path if it is absent, so the first save also builds the path.
+    ''' A user without the right to write the key gets nothing stored, and no error.
     ''' </summary>
     Public Sub RegValue_Set(ByVal Racine As RegRoot, ByVal Key As String, ByVal ValueName As String, ByVal Valeur As String)
         Dim k As RegistryKey
 
-        Select Case Racine
-            Case RegRoot.HKCR
-                k = Registry.CurrentUser.CreateSubKey(Key)
-            Case RegRoot.HKLM
-                k = Registry.LocalMachine.CreateSubKey(Key)
-        End Select
+        Try
+            Select Case Racine
+                Case RegRoot.HKCR
+                    k = Registry.CurrentUser.CreateSubKey(Key)
+                Case RegRoot.HKLM
+                    k = Registry.LocalMachine.CreateSubKey(Key)
+            End Select
 
-        k.SetValue(ValueName.ToString(), Valeur.ToString())
+            k.SetValue(ValueName.ToString(), Valeur.ToString())
+            k.Close()
+        Catch ex As UnauthorizedAccessException
+        Catch ex As Security.SecurityException
+        End Try
 
     End Sub
 

@@ -42,7 +42,7 @@ int32_t GetForegroundWindow(void)
     return focus == None || focus == PointerRoot ? 0 : (int32_t)focus;
 }
 
-int64_t BringWindowToTop(int64_t hWnd)
+int32_t BringWindowToTop(int32_t hWnd)
 {
     Display *d = Connection();
     if (!d || !hWnd)
@@ -62,19 +62,18 @@ int32_t SetForegroundWindow(int32_t hWnd)
     return 1;
 }
 
-int64_t keybd_event(uint8_t bVk, uint8_t bScan, int64_t dwFlags, int64_t dwExtraInfo)
+void keybd_event(uint8_t bVk, uint8_t bScan, uint32_t dwFlags, uintptr_t dwExtraInfo)
 {
     Display *d = Connection();
     KeySym sym;
     if (!d)
-        return 0;
+        return;
     if (bVk == VK_CONTROL)
         sym = XK_Control_L;
     else if (bVk >= 'A' && bVk <= 'Z')
         sym = XK_a + (bVk - 'A');
     else
-        return 0;
+        return;
     XTestFakeKeyEvent(d, XKeysymToKeycode(d, sym), !(dwFlags & KEYEVENTF_KEYUP), CurrentTime);
     Flush(d);
-    return 0;
 }
