@@ -50,7 +50,7 @@ Module Registre
                     k = Registry.LocalMachine.CreateSubKey(Key)
             End Select
 
-            k.SetValue(ValueName.ToString(), Valeur.ToString())
+            k.SetValue(ValueName, Valeur)
             k.Close()
         Catch ex As UnauthorizedAccessException
         Catch ex As Security.SecurityException
