@@ -181,7 +181,7 @@ Public Class KeyFrame_Hindi
     ''' One handler serves all 61 keys. A new key must be listed here and in the RollOver handler,
     ''' or it will do nothing.
     ''' </summary>
-    Private Sub KeyButton_ButtonButtonClick(ByVal Symbol As String, ByVal SpecialSymbol As String) Handles _
+    Private Sub KeyButton_ButtonClick(ByVal Symbol As String, ByVal SpecialSymbol As String) Handles _
     KeyButton1.ButtonClick, KeyButton2.ButtonClick, KeyButton3.ButtonClick, KeyButton4.ButtonClick, KeyButton5.ButtonClick, _
     KeyButton6.ButtonClick, KeyButton7.ButtonClick, KeyButton8.ButtonClick, KeyButton9.ButtonClick, KeyButton10.ButtonClick, _
     KeyButton11.ButtonClick, KeyButton12.ButtonClick, KeyButton13.ButtonClick, KeyButton14.ButtonClick, KeyButton15.ButtonClick, _
